@@ -125,7 +125,7 @@ Public Class base64
                 ' Only whole bytes are emitted, and trailing fill bits are dropped. Example: "QQ"
                 ' gives 12 bits and one byte, 01000001 = 65.
                 For lngBinDataIndex = 1 To Len(strBinData) - 7 Step 8
-                    strBase64Data = strBase64Data & Chr$(BinToDez(Mid$(strBinData, lngBinDataIndex, 8)))
+                    strBase64Data = strBase64Data & Chr(BinToDez(Mid$(strBinData, lngBinDataIndex, 8)))
                 Next
                 strBinData = ""
             End If

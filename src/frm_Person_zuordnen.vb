@@ -63,7 +63,7 @@ L0:     MsgBox(Err.Description & "   Fehlertext:" & s)
             dz.person_suche_ewonr(txt_ewonr.Text, 2)
         Else
             Dim dz As New datenzugriff_ora
-            dz.load_pers_abgleich()
+            dz.person_suche_ewonr(txt_ewonr.Text, 2)
         End If
 
         dt.Rows.Clear()
