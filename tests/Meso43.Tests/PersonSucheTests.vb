@@ -1,0 +1,88 @@
+Imports System.Data
+Imports System.Reflection
+
+' Module 1 (frm_person_suche) against the register stand-in on 127.0.0.1:8043. mesodaten writes
+' into the form's default instance, so the tests work on that instance (one per thread).
+Public Class PersonSucheTests
+    Private ReadOnly frm As frm_person_suche
+
+    Public Sub New()
+        Dim b64 As New base64
+        g_mesoeinstellungen.mesourl = "http://127.0.0.1:8043/MesoWebService43"
+        g_mesoeinstellungen.mesonutzer64 = b64.DataToBase64("meso43")
+        g_mesoeinstellungen.mesopwd64 = b64.DataToBase64("geheim")
+        g_mesoeinstellungen.mesomandant = 1
+        frm = Global.Meso43.My.MyProject.Forms.frm_person_suche
+        frm.grid1.DataSource = Nothing
+        frm.Grid_Adresse.DataSource = Nothing
+    End Sub
+
+    Private Function Zeilen(grid As DataGridView) As List(Of DataRow)
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).ToList()
+    End Function
+
+    ' Runs the action and closes each message box it opens; returns "caption|text" of each.
+    Private Function Meldungen(aktion As Action) As List(Of String)
+        Dim texte As New List(Of String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                   texte.Add(f.Text & "|" & f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                                   f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        aktion()
+        t.Dispose()
+        Return texte
+    End Function
+
+    <Fact>
+    Public Sub Suche_nach_Name_zeigt_die_Personen_und_die_Trefferzahl()
+        frm.txt_nname.Text = "Müller"
+        frm.txt_ort.Text = "Musterstadt"
+        frm.btn_suchen.PerformClick()
+        Dim z = Zeilen(frm.grid1)
+        Assert.Equal({"1001", "1002"}, z.Select(Function(r) CStr(r("EWO-ID"))).OrderBy(Function(s) s))
+        Assert.All(z, Sub(r) Assert.Equal("Müller", r("Name")))
+        Assert.EndsWith("Anzahl Treffer:2", frm.txt_status.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Suche_ohne_Namen_meldet_es_und_fragt_nicht_an()
+        frm.txt_nname.Text = ""
+        frm.txt_ort.Text = "Musterstadt"
+        Assert.Equal({"Angabe fehlt|Sie müssen einen Nachnamen eintragen!"}, Meldungen(Sub() frm.btn_suchen.PerformClick()))
+        Assert.Null(frm.grid1.DataSource)
+    End Sub
+
+    <Fact>
+    Public Sub Suche_nach_EWO_Nr_zeigt_die_Person()
+        frm.txt_ewonr.Text = "1002"
+        frm.btn_ewo.PerformClick()
+        Dim r = Assert.Single(Zeilen(frm.grid1))
+        Assert.Equal("1002", r("EWO-ID"))
+        Assert.Equal("Erika", r("Vorname"))
+    End Sub
+
+    <Fact>
+    Public Sub Klick_auf_eine_Person_zeigt_alle_ihre_Adressen_mit_dem_Abfragegrund()
+        Dim dt As New DataTable
+        dt.Columns.Add("EWO-ID")
+        dt.Rows.Add("1001")
+        frm.grid1.DataSource = dt
+        frm.txt_nutzer.Text = "Sachbearbeiter"
+        frm.txt_akte.Text = "AZ-7"
+        frm.txt_grund.Text = "Wohngeld"
+        g_mesoeinstellungen.meso_suchgrund = True
+        Try
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.grid1, {New DataGridViewCellEventArgs(0, 0)})
+        Finally
+            g_mesoeinstellungen.meso_suchgrund = False
+        End Try
+        Assert.Equal("Sachbearbeiter|AZ-7|Wohngeld", g_mesoeinstellungen.meso_verfahrensnutzer & "|" & g_mesoeinstellungen.meso_aktenzeichen & "|" & g_mesoeinstellungen.meso_abfragegrund)
+        Dim z = Zeilen(frm.Grid_Adresse)
+        Assert.Equal({"0", "1"}, z.Select(Function(r) CStr(r("Index"))))
+        Assert.Equal({"alt", "aktuell"}, z.Select(Function(r) CStr(r("Status"))))
+    End Sub
+End Class
