@@ -454,8 +454,8 @@ ERR_Modul:
     End Function
 
     ''' <summary>
-    ''' Looks up one resident ID and binds the hits like SuchePersonen. The request carries no
-    ''' username or password headers.
+    ''' Looks up one resident ID and binds the hits like SuchePersonen, with the username and
+    ''' password headers.
     ''' </summary>
     Function SuchePersonEwonr(ewonr As String, zielform As Integer)
         Dim mesoproxy As System.Net.WebProxy
@@ -508,7 +508,13 @@ ERR_Modul:
             abf_view.aktenzeichen = "123"
             abf_view.grundDerAnfrage = "EWONR suchen"
         End If
-        status_view = service.abfragePerson(abf_view)
+        Using scope As New OperationContextScope(service.InnerChannel)
+            Dim requestMessage As New HttpRequestMessageProperty()
+            requestMessage.Headers.Add("X-username", g_mesoeinstellungen.mesonutzer64)
+            requestMessage.Headers.Add("X-password", g_mesoeinstellungen.mesopwd64)
+            OperationContext.Current.OutgoingMessageProperties(HttpRequestMessageProperty.Name) = requestMessage
+            status_view = service.abfragePerson(abf_view)
+        End Using
 
 
         ' Only 14 columns, without the second street key, current address and block note, so the

@@ -12,7 +12,7 @@ Namespace Meso43
     Partial Public Class abfrageAgsRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute([Namespace]:="MesoWebService43")>  _
         Public suchprofil As suchprofil41
         
         Public Sub New()
@@ -33,7 +33,7 @@ Namespace Meso43
     Partial Public Class abfrageAgsResponse
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute([Namespace]:="MesoWebService43")>  _
         Public suchergebnis As suchergebnisGemeindeschluessel
         
         Public Sub New()
@@ -54,7 +54,7 @@ Namespace Meso43
     Partial Public Class abfrageOrteRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute([Namespace]:="MesoWebService43")>  _
         Public suchprofil As suchprofil41
         
         Public Sub New()
@@ -75,7 +75,7 @@ Namespace Meso43
     Partial Public Class abfrageOrteResponse
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute([Namespace]:="MesoWebService43")>  _
         Public suchergebnis As suchergebnisOrteGIS41
         
         Public Sub New()
@@ -96,7 +96,7 @@ Namespace Meso43
     Partial Public Class abfrageStrassenRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute([Namespace]:="MesoWebService43")>  _
         Public suchprofil As suchprofil41
         
         Public Sub New()
@@ -117,7 +117,7 @@ Namespace Meso43
     Partial Public Class abfrageStrassenResponse
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute([Namespace]:="MesoWebService43")>  _
         Public suchergebnis As suchergebnisStrassenGIS41
         
         Public Sub New()
@@ -150,7 +150,7 @@ Namespace Meso43
     Partial Public Class abfrageMandantenResponse
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute("mandanten")>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute("mandanten", [Namespace]:="MesoWebService43")>  _
         Public mandanten() As mandant
         
         Public Sub New()
@@ -171,7 +171,7 @@ Namespace Meso43
     Partial Public Class abfragePersonRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute([Namespace]:="MesoWebService43")>  _
         Public suchprofil As suchprofilPerson
         
         Public Sub New()
@@ -192,7 +192,7 @@ Namespace Meso43
     Partial Public Class abfragePersonResponse
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="MesoWebService43", Order:=0), System.Xml.Serialization.XmlElementAttribute([Namespace]:="MesoWebService43")>  _
         Public suchergebnis As suchergebnisPerson
         
         Public Sub New()
