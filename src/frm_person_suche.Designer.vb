@@ -313,7 +313,7 @@ Partial Class frm_person_suche
         Me.btn_ewo.ForeColor = System.Drawing.Color.Blue
         Me.btn_ewo.Image = My.Resources.Resources.search_icon_32
         Me.btn_ewo.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btn_ewo.Location = New System.Drawing.Point(786, 150)
+        Me.btn_ewo.Location = New System.Drawing.Point(786, 158)
         Me.btn_ewo.Name = "btn_ewo"
         Me.btn_ewo.Size = New System.Drawing.Size(180, 45)
         Me.btn_ewo.TabIndex = 26

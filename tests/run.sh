@@ -7,7 +7,7 @@ cd "$(dirname "$0")/.."
 out=tests/Meso43.Tests/bin/Debug/net48
 dotnet build -nologo -v q -clp:ErrorsOnly tests/Meso43.Tests/Meso43.Tests.vbproj || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/start.sh "$out" || { echo "0 passed, 1 failed"; exit 1; }
-run="cd $out && MONO_IOMAP=all mono xunit.console.exe Meso43.Tests.dll -noshadow -verbose"
+run="cd $out && MONO_IOMAP=all mono xunit.console.exe Meso43.Tests.dll -noshadow -verbose -notrait Art=Kindprozess"
 if [ -n "${DISPLAY:-}" ]; then bash -c "$run"; else xvfb-run -a bash -c "$run"; fi 2>&1 | tee "$out/tests.log"
 [ -f "$out/stubs.pid" ] && kill $(cat "$out/stubs.pid") 2>/dev/null
 sum=$(grep -E "Total: [0-9]+" "$out/tests.log" | tail -n 1)

@@ -100,6 +100,7 @@ Module MesoService
         End Using
         Dim b = New UTF8Encoding(False).GetBytes(sw.ToString())
         k.Response.ContentType = "text/xml; charset=utf-8"
+        k.Response.KeepAlive = False
         k.Response.ContentLength64 = b.Length
         k.Response.OutputStream.Write(b, 0, b.Length)
         k.Response.Close()

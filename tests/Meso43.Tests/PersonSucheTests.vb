@@ -13,6 +13,7 @@ Public Class PersonSucheTests
         g_mesoeinstellungen.mesopwd64 = b64.DataToBase64("geheim")
         g_mesoeinstellungen.mesomandant = 1
         frm = Global.Meso43.My.MyProject.Forms.frm_person_suche
+        frm.Show()
         frm.grid1.DataSource = Nothing
         frm.Grid_Adresse.DataSource = Nothing
     End Sub
@@ -21,7 +22,8 @@ Public Class PersonSucheTests
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).ToList()
     End Function
 
-    ' Runs the action and closes each message box it opens; returns "caption|text" of each.
+    ' Runs the action and closes each message box it opens (they would block the run); returns
+    ' "caption|text" of each.
     Private Function Meldungen(aktion As Action) As List(Of String)
         Dim texte As New List(Of String)
         Dim t As New Timer With {.Interval = 200}
@@ -41,7 +43,7 @@ Public Class PersonSucheTests
     Public Sub Suche_nach_Name_zeigt_die_Personen_und_die_Trefferzahl()
         frm.txt_nname.Text = "Müller"
         frm.txt_ort.Text = "Musterstadt"
-        frm.btn_suchen.PerformClick()
+        Assert.Empty(Meldungen(Sub() frm.btn_suchen.PerformClick()))
         Dim z = Zeilen(frm.grid1)
         Assert.Equal({"1001", "1002"}, z.Select(Function(r) CStr(r("EWO-ID"))).OrderBy(Function(s) s))
         Assert.All(z, Sub(r) Assert.Equal("Müller", r("Name")))
@@ -59,7 +61,7 @@ Public Class PersonSucheTests
     <Fact>
     Public Sub Suche_nach_EWO_Nr_zeigt_die_Person()
         frm.txt_ewonr.Text = "1002"
-        frm.btn_ewo.PerformClick()
+        Assert.Empty(Meldungen(Sub() frm.btn_ewo.PerformClick()))
         Dim r = Assert.Single(Zeilen(frm.grid1))
         Assert.Equal("1002", r("EWO-ID"))
         Assert.Equal("Erika", r("Vorname"))
@@ -69,16 +71,18 @@ Public Class PersonSucheTests
     Public Sub Klick_auf_eine_Person_zeigt_alle_ihre_Adressen_mit_dem_Abfragegrund()
         Dim dt As New DataTable
         dt.Columns.Add("EWO-ID")
-        dt.Rows.Add("1001")
+        dt.Rows.Add("1006")
         frm.grid1.DataSource = dt
         frm.txt_nutzer.Text = "Sachbearbeiter"
         frm.txt_akte.Text = "AZ-7"
         frm.txt_grund.Text = "Wohngeld"
         g_mesoeinstellungen.meso_suchgrund = True
+        g_mesoeinstellungen.mesoalleWHG = -1 ' ini [meso_suche] AlleWHG=-1: all dwellings, not only the current one
         Try
-            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.grid1, {New DataGridViewCellEventArgs(0, 0)})
+            Assert.Empty(Meldungen(Sub() GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.grid1, {New DataGridViewCellEventArgs(0, 0)})))
         Finally
             g_mesoeinstellungen.meso_suchgrund = False
+            g_mesoeinstellungen.mesoalleWHG = 0
         End Try
         Assert.Equal("Sachbearbeiter|AZ-7|Wohngeld", g_mesoeinstellungen.meso_verfahrensnutzer & "|" & g_mesoeinstellungen.meso_aktenzeichen & "|" & g_mesoeinstellungen.meso_abfragegrund)
         Dim z = Zeilen(frm.Grid_Adresse)
