@@ -22,28 +22,19 @@ Public Class PersonSucheTests
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).ToList()
     End Function
 
-    ' Runs the action and closes each message box it opens (they would block the run); returns
-    ' "caption|text" of each.
-    Private Function Meldungen(aktion As Action) As List(Of String)
-        Dim texte As New List(Of String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                   texte.Add(f.Text & "|" & f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                                   f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        aktion()
-        t.Dispose()
-        Return texte
+    ' Runs the action and closes each message box it opens; returns their texts.
+    Private Function Gemeldet(aktion As Action) As List(Of String)
+        Using m As New Meldungen
+            aktion()
+            Return m.Texte
+        End Using
     End Function
 
     <Fact>
     Public Sub Suche_nach_Name_zeigt_die_Personen_und_die_Trefferzahl()
         frm.txt_nname.Text = "Müller"
         frm.txt_ort.Text = "Musterstadt"
-        Assert.Empty(Meldungen(Sub() frm.btn_suchen.PerformClick()))
+        Assert.Empty(Gemeldet(Sub() frm.btn_suchen.PerformClick()))
         Dim z = Zeilen(frm.grid1)
         Assert.Equal({"1001", "1002"}, z.Select(Function(r) CStr(r("EWO-ID"))).OrderBy(Function(s) s))
         Assert.All(z, Sub(r) Assert.Equal("Müller", r("Name")))
@@ -54,14 +45,14 @@ Public Class PersonSucheTests
     Public Sub Suche_ohne_Namen_meldet_es_und_fragt_nicht_an()
         frm.txt_nname.Text = ""
         frm.txt_ort.Text = "Musterstadt"
-        Assert.Equal({"Angabe fehlt|Sie müssen einen Nachnamen eintragen!"}, Meldungen(Sub() frm.btn_suchen.PerformClick()))
+        Assert.Equal({"Sie müssen einen Nachnamen eintragen!"}, Gemeldet(Sub() frm.btn_suchen.PerformClick()))
         Assert.Null(frm.grid1.DataSource)
     End Sub
 
     <Fact>
     Public Sub Suche_nach_EWO_Nr_zeigt_die_Person()
         frm.txt_ewonr.Text = "1002"
-        Assert.Empty(Meldungen(Sub() frm.btn_ewo.PerformClick()))
+        Assert.Empty(Gemeldet(Sub() frm.btn_ewo.PerformClick()))
         Dim r = Assert.Single(Zeilen(frm.grid1))
         Assert.Equal("1002", r("EWO-ID"))
         Assert.Equal("Erika", r("Vorname"))
@@ -79,7 +70,7 @@ Public Class PersonSucheTests
         g_mesoeinstellungen.meso_suchgrund = True
         g_mesoeinstellungen.mesoalleWHG = -1 ' ini [meso_suche] AlleWHG=-1: all dwellings, not only the current one
         Try
-            Assert.Empty(Meldungen(Sub() GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.grid1, {New DataGridViewCellEventArgs(0, 0)})))
+            Assert.Empty(Gemeldet(Sub() GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.grid1, {New DataGridViewCellEventArgs(0, 0)})))
         Finally
             g_mesoeinstellungen.meso_suchgrund = False
             g_mesoeinstellungen.mesoalleWHG = 0
