@@ -235,7 +235,7 @@ Namespace Meso43
         
         Public Function abfrageAgs(ByVal suchprofil As suchprofil41) As suchergebnisGemeindeschluessel
             Dim inValue As Meso43.abfrageAgsRequest = New Meso43.abfrageAgsRequest(suchprofil)
-            Dim retVal As Meso43.abfrageAgsResponse = CType(Me,Meso43.MesoWebService43).abfrageAgs(inValue)
+            Dim retVal As Meso43.abfrageAgsResponse = OhneSyncContext(Function() CType(Me,Meso43.MesoWebService43).abfrageAgs(inValue))
             Return retVal.suchergebnis
         End Function
         
@@ -250,7 +250,7 @@ Namespace Meso43
         
         Public Function abfrageOrte(ByVal suchprofil As suchprofil41) As suchergebnisOrteGIS41
             Dim inValue As Meso43.abfrageOrteRequest = New Meso43.abfrageOrteRequest(suchprofil)
-            Dim retVal As Meso43.abfrageOrteResponse = CType(Me,Meso43.MesoWebService43).abfrageOrte(inValue)
+            Dim retVal As Meso43.abfrageOrteResponse = OhneSyncContext(Function() CType(Me,Meso43.MesoWebService43).abfrageOrte(inValue))
             Return retVal.suchergebnis
         End Function
         
@@ -265,7 +265,7 @@ Namespace Meso43
         
         Public Function abfrageStrassen(ByVal suchprofil As suchprofil41) As suchergebnisStrassenGIS41
             Dim inValue As Meso43.abfrageStrassenRequest = New Meso43.abfrageStrassenRequest(suchprofil)
-            Dim retVal As Meso43.abfrageStrassenResponse = CType(Me,Meso43.MesoWebService43).abfrageStrassen(inValue)
+            Dim retVal As Meso43.abfrageStrassenResponse = OhneSyncContext(Function() CType(Me,Meso43.MesoWebService43).abfrageStrassen(inValue))
             Return retVal.suchergebnis
         End Function
         
@@ -280,7 +280,7 @@ Namespace Meso43
         
         Public Function abfrageMandanten() As mandant()
             Dim inValue As Meso43.abfrageMandantenRequest = New Meso43.abfrageMandantenRequest()
-            Dim retVal As Meso43.abfrageMandantenResponse = CType(Me,Meso43.MesoWebService43).abfrageMandanten(inValue)
+            Dim retVal As Meso43.abfrageMandantenResponse = OhneSyncContext(Function() CType(Me,Meso43.MesoWebService43).abfrageMandanten(inValue))
             Return retVal.mandanten
         End Function
         
@@ -295,12 +295,26 @@ Namespace Meso43
         
         Public Function abfragePerson(ByVal suchprofil As suchprofilPerson) As suchergebnisPerson
             Dim inValue As Meso43.abfragePersonRequest = New Meso43.abfragePersonRequest(suchprofil)
-            Dim retVal As Meso43.abfragePersonResponse = CType(Me,Meso43.MesoWebService43).abfragePerson(inValue)
+            Dim retVal As Meso43.abfragePersonResponse = OhneSyncContext(Function() CType(Me,Meso43.MesoWebService43).abfragePerson(inValue))
             Return retVal.suchergebnis
         End Function
         
         Public Function abfragePersonAsync(ByVal request As Meso43.abfragePersonRequest) As System.Threading.Tasks.Task(Of Meso43.abfragePersonResponse) Implements Meso43.MesoWebService43.abfragePersonAsync
             Return MyBase.Channel.abfragePersonAsync(request)
+        End Function
+        
+        ''' <summary>
+        ''' Mono's WCF can finish a call through the thread's SynchronizationContext, which on the
+        ''' forms' thread waits for that very call, so the call runs without it.
+        ''' </summary>
+        Private Shared Function OhneSyncContext(Of T)(ByVal aufruf As System.Func(Of T)) As T
+            Dim kontext As System.Threading.SynchronizationContext = System.Threading.SynchronizationContext.Current
+            System.Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+            Try
+                Return aufruf()
+            Finally
+                System.Threading.SynchronizationContext.SetSynchronizationContext(kontext)
+            End Try
         End Function
         
         Private Shared Function GetBindingForEndpoint(ByVal url As String) As System.ServiceModel.Channels.Binding
