@@ -9,13 +9,18 @@ Public Class ModulTests
     Private ReadOnly iniPfad As String = Application.StartupPath & "/Einstellungen_meso.ini"
     Private ReadOnly iniInhalt As String = IO.File.ReadAllText(iniPfad)
     Private ReadOnly m As New Meldungen
+    Private ReadOnly gestartet As New List(Of startform)
 
     Public Sub New()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Hide()
+        Next
         GetType(startform).GetMethod("einstellungen_laden", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(New startform, Nothing)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         IO.File.WriteAllText(iniPfad, iniInhalt)
+        gestartet.ForEach(Sub(f) f.Dispose())
         m.Dispose()
     End Sub
 
@@ -32,11 +37,15 @@ Public Class ModulTests
         End Using
     End Function
 
-    ''' <summary>Shows a new start form and lets its three timed steps run.</summary>
-    Private Function Starten(Optional ByVal ms As Integer = 4000) As startform
+    '''<summary>Shows a new start form and lets its timed steps run until fertig holds (15 s at most).</summary>
+    Private Function Starten(ByVal fertig As Func(Of startform, Boolean)) As startform
         Dim f As New startform
+        gestartet.Add(f)
         f.Show()
-        m.Warten(ms)
+        Dim ende = Now.AddSeconds(15)
+        Do Until fertig(f) OrElse Now > ende
+            m.Warten(100)
+        Loop
         Return f
     End Function
 
@@ -46,9 +55,8 @@ Public Class ModulTests
 
     <Fact>
     Public Sub Start_opens_the_module_of_the_criteria_row()
-        Dim f = Starten()
+        Dim f = Starten(Function(s) Not s.Visible)
         Assert.Equal("Programm-Modul:    Personensuche für neue Akte", f.lbl_status.Text)
-        Assert.False(f.Visible)
         Offen(GetType(frm_person_suche)).Hide()
         Assert.Empty(m.Texte)
     End Sub
@@ -58,9 +66,10 @@ Public Class ModulTests
         Dim zeile = Sql("select pcname from tmp_meso_kriterien")
         Sql("update tmp_meso_kriterien set pcname = 'ANDERER'")
         Try
-            Dim f = Starten()
+            Dim f = Starten(Function(s) m.Texte.Count > 0)
             Assert.Equal({"Es sind Fehler aufgetreten - Kein Datensatz in Kriterientabelle"}, m.Texte)
-            Assert.True(f.btn_ende.Visible And f.Visible)
+            Assert.True(f.btn_ende.Visible, "btn_ende")
+            Assert.True(f.Visible, "startform")
         Finally
             Sql("update tmp_meso_kriterien set pcname = '" & zeile & "'")
         End Try
@@ -69,7 +78,7 @@ Public Class ModulTests
     <Fact>
     Public Sub Start_without_ini_shows_the_red_settings_icon()
         IO.File.Delete(iniPfad)
-        Dim f = Starten(1800)
+        Dim f = Starten(Function(s) m.Texte.Count > 0)
         Assert.True(f.bild_ini_fehler.Visible)
         Assert.False(f.bild_ini_gruen.Visible)
         Assert.Contains("Einstellungen_meso.ini", m.Texte(0))
@@ -78,7 +87,7 @@ Public Class ModulTests
     <Fact>
     Public Sub Start_with_unreachable_database_shows_the_red_database_icon()
         Ini("datenbank", "DB_SERVER", "127.0.0.1,1")
-        Dim f = Starten()
+        Dim f = Starten(Function(s) m.Texte.Count > 0)
         Assert.True(f.bild_db_fehler.Visible)
         Assert.Contains("Fehler bei der Datenbank - Anbindung", m.Texte)
     End Sub
@@ -146,7 +155,7 @@ Public Class ModulTests
     ''' </summary>
     <Fact, Trait("Art", "Kindprozess")>
     Public Sub Module_2_child_process()
-        Starten()
+        Starten(Function(s) Offen(GetType(frm_Person_abgleich)) IsNot Nothing)
         Dim f = CType(Offen(GetType(frm_Person_abgleich)), frm_Person_abgleich)
         Assert.Equal(2, f.grid_wwplus.Rows.Count)
         f.btn_suche.PerformClick()
