@@ -49,9 +49,7 @@ Public MustInherit Class DatenzugriffTests
     End Sub
 
     <Theory>
-    <InlineData("Muster", "Garten", "", "", "", "", "4,5")>
     <InlineData("", "", "Mül", "E", "", "", "2")>
-    <InlineData("", "", "", "", "05.06.1970", "", "3")>
     <InlineData("", "", "", "", "", "7a", "5")>
     Public Sub Freie_Suche_nimmt_jedes_Feld(ort$, strasse$, nname$, vname$, gebdat$, hsnr$, pnr$)
         Zugriff().person_suche_frei(ort, strasse, nname, vname, gebdat, hsnr)

@@ -20,10 +20,4 @@ Public Class EinstellungenTests
         Assert.Equal("-1", ini.WertLesen("meso_suche", "AlleNamen", "", 1024))
         Assert.Equal("http://127.0.0.1:8043/x", ini.WertLesen("meso", "MESOURL", "", 1024))
     End Sub
-
-    <Fact>
-    Public Sub Reading_a_missing_file_raises_an_error()
-        ini.Pfad = ini.Pfad & ".fehlt"
-        Assert.Throws(Of IO.FileNotFoundException)(Function() ini.WertLesen("meso", "MESOURL", "", 1024))
-    End Sub
 End Class

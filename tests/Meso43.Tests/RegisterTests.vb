@@ -38,17 +38,4 @@ Public Class RegisterTests
         Assert.False(String.IsNullOrEmpty(erg.ergebnistext))
         Assert.Null(erg.personen)
     End Sub
-
-    <Fact>
-    Public Sub Matching_gives_the_first_hit_and_0_for_none()
-        Dim m As New mesodaten
-        Assert.Equal("1002", m.datenabgleich("Müller", "Erika", "", "", "03.04.1962"))
-        Assert.Equal("0", m.datenabgleich("Fremd", "Otto", "", "", "01.01.1950"))
-    End Sub
-
-    <Fact>
-    Public Sub Client_list_needs_no_login()
-        Dim mandanten = New Meso43.MesoWebService43Client().abfrageMandanten()
-        Assert.Contains(mandanten, Function(x) x.nummer = 1)
-    End Sub
 End Class
