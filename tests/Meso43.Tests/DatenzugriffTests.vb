@@ -8,14 +8,10 @@ Public MustInherit Class DatenzugriffTests
     Protected MustOverride Function Zugriff() As Datenzugriff
 
     Protected Sub New(art As Short, verbindung As String)
-        Dim b64 As New base64, d = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Dim d = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Einstellungen_laden()
         g_dbeinstellungen.dbart = art
         g_dbeinstellungen.dbconnect = verbindung
-        g_dbeinstellungen.winnutzer = UCase(Environment.UserName)
-        g_mesoeinstellungen.mesourl = "http://127.0.0.1:8043/MesoWebService43"
-        g_mesoeinstellungen.mesonutzer64 = b64.DataToBase64("meso43")
-        g_mesoeinstellungen.mesopwd64 = b64.DataToBase64("geheim")
-        g_mesoeinstellungen.mesomandant = 1
         Do Until IO.File.Exists(IO.Path.Combine(d.FullName, "stubs", "seed.sql"))
             d = d.Parent
         Loop

@@ -31,3 +31,12 @@ Public Class Meldungen
         uhr.Dispose()
     End Sub
 End Class
+
+Public Module Testumgebung
+    '''<summary>Loads the settings from the ini beside the tests, as startform does at the start.</summary>
+    Public Sub Einstellungen_laden()
+        Using f As New startform
+            GetType(startform).GetMethod("einstellungen_laden", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+        End Using
+    End Sub
+End Module

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The start and modules 2, 4 and 7 as a user runs them, against the stand-ins that tests/run.sh
 ''' starts on the test folder's meso43.db. Settings come from the shipped ini beside the tests.
@@ -15,7 +13,7 @@ Public Class ModulTests
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             f.Hide()
         Next
-        GetType(startform).GetMethod("einstellungen_laden", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(New startform, Nothing)
+        Einstellungen_laden()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -7,11 +7,7 @@ Public Class PersonSucheTests
     Private ReadOnly frm As frm_person_suche
 
     Public Sub New()
-        Dim b64 As New base64
-        g_mesoeinstellungen.mesourl = "http://127.0.0.1:8043/MesoWebService43"
-        g_mesoeinstellungen.mesonutzer64 = b64.DataToBase64("meso43")
-        g_mesoeinstellungen.mesopwd64 = b64.DataToBase64("geheim")
-        g_mesoeinstellungen.mesomandant = 1
+        Einstellungen_laden()
         frm = Global.Meso43.My.MyProject.Forms.frm_person_suche
         frm.Show()
         frm.grid1.DataSource = Nothing

@@ -3,11 +3,7 @@ Imports System.ServiceModel.Channels
 
 Public Class RegisterTests
     Public Sub New()
-        Dim b As New base64
-        g_mesoeinstellungen.mesourl = "http://127.0.0.1:8043/MesoWebService43"
-        g_mesoeinstellungen.mesomandant = 1
-        g_mesoeinstellungen.mesonutzer64 = b.DataToBase64("meso43")
-        g_mesoeinstellungen.mesopwd64 = b.DataToBase64("geheim")
+        Einstellungen_laden()
     End Sub
 
     ''' <summary>A person search as the forms make it: headers in an OperationContextScope.</summary>
