@@ -4,14 +4,15 @@ Imports System.ServiceModel
 Imports System.ServiceModel.Channels
 
 ''' <summary>
-''' Data layer on SQL Server (System.Data.SqlClient on g_dbeinstellungen.dbconnect). Every statement
+''' Data layer on SQL Server (System.Data.SqlClient on the fields of g_dbeinstellungen). Every statement
 ''' goes through verbindung() and marker(), so datenzugriff_ora replaces only those two and shares
 ''' all statements and rules here. Errors are written to the log.
 ''' </summary>
 Public Class Datenzugriff
 
     Protected Overridable Function verbindung() As DbConnection
-        Return New SqlConnection(g_dbeinstellungen.dbconnect)
+        Return New SqlConnection("Data Source=" & g_dbeinstellungen.dbserver & ";Initial Catalog=" & g_dbeinstellungen.dbdatenbank _
+            & ";User ID=" & g_dbeinstellungen.dbuser & ";Password=" & g_dbeinstellungen.dbpwd)
     End Function
 
     ''' <summary>
@@ -96,7 +97,7 @@ Public Class Datenzugriff
     End Function
 
     ''' <summary>
-    ''' n: 1 abgleich_status, 2 frm_Person_abgleich, 3 frm_Daten_abgleich, 4 frm_Person_zuordnen.
+    ''' n: 1 abgleich_status, 2 frm_Person_abgleich, 3 frm_Daten_abgleich, 4 frm_Person_zuordnen, 5 frm_person_suche.
     ''' </summary>
     Public Sub load_mssql_abgleich(ByVal n As Integer)
         Dim nutzer As TextBox, akte As TextBox = Nothing, grund As TextBox = Nothing
@@ -112,6 +113,10 @@ Public Class Datenzugriff
                 Case 3
                     nutzer = frm_Daten_abgleich.txt_nutzer
                     frm_Daten_abgleich.txt_anzds.Text = lese("select count(*) from person where ewo is null")(0)(0)
+                Case 5
+                    nutzer = frm_person_suche.txt_nutzer
+                    akte = frm_person_suche.txt_akte
+                    grund = frm_person_suche.txt_grund
                 Case Else
                     nutzer = frm_Person_zuordnen.txt_nutzer
                     akte = frm_Person_zuordnen.txt_akte

@@ -2,7 +2,7 @@ Imports System.Data.Common
 Imports Oracle.ManagedDataAccess.Client
 
 ''' <summary>
-''' Data layer on Oracle (Oracle.ManagedDataAccess.Client on g_dbeinstellungen.dbconnect): the same
+''' Data layer on Oracle (Oracle.ManagedDataAccess.Client on the fields of g_dbeinstellungen): the same
 ''' statements and rules as Datenzugriff, on an Oracle connection with :name parameters. The *_ora
 ''' members are the names the forms call on this side.
 ''' </summary>
@@ -10,7 +10,8 @@ Public Class datenzugriff_ora
     Inherits Datenzugriff
 
     Protected Overrides Function verbindung() As DbConnection
-        Return New OracleConnection(g_dbeinstellungen.dbconnect)
+        Return New OracleConnection("Data Source=" & g_dbeinstellungen.dbdatenbank & ";User Id=" & g_dbeinstellungen.dbuser _
+            & ";Password=" & g_dbeinstellungen.dbpwd)
     End Function
 
     Protected Overrides Function marker() As String

@@ -6,6 +6,13 @@ Public Class frm_person_suche
 
     Private Sub frm_person_suche_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Version.Text = "Version vom 29.03.2023"
+        If g_dbeinstellungen.dbart = 1 Then
+            Dim m1 As New Datenzugriff
+            m1.load_mssql_abgleich(5)
+        Else
+            Dim m1 As New datenzugriff_ora
+            m1.load_oracle_abgleich(5)
+        End If
     End Sub
 
     Private Sub frm_person_suche_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

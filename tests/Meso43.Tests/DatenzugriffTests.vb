@@ -7,11 +7,10 @@ Imports Oracle.ManagedDataAccess.Client
 Public MustInherit Class DatenzugriffTests
     Protected MustOverride Function Zugriff() As Datenzugriff
 
-    Protected Sub New(art As Short, verbindung As String)
+    Protected Sub New(art As Short)
         Dim d = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         Einstellungen_laden()
         g_dbeinstellungen.dbart = art
-        g_dbeinstellungen.dbconnect = verbindung
         Do Until IO.File.Exists(IO.Path.Combine(d.FullName, "stubs", "seed.sql"))
             d = d.Parent
         Loop
@@ -114,7 +113,8 @@ Public MustInherit Class DatenzugriffTests
     <Fact>
     Public Sub Verbindungstest_scheitert_an_falscher_Datenquelle()
         Assert.True(Zugriff().test_connection())
-        g_dbeinstellungen.dbconnect = g_dbeinstellungen.dbconnect.Replace("meso43.db", "fehlt.db").Replace("14330", "14339") & ";Connect Timeout=2"
+        g_dbeinstellungen.dbdatenbank = "fehlt.db"
+        g_dbeinstellungen.dbpwd = "falsch"
         Assert.False(Zugriff().test_connection())
     End Sub
 End Class
@@ -122,7 +122,7 @@ End Class
 Public Class DatenzugriffOracleTests
     Inherits DatenzugriffTests
     Public Sub New()
-        MyBase.New(2, "Data Source=meso43.db;User Id=MESO;Password=meso")
+        MyBase.New(2)
     End Sub
     Protected Overrides Function Zugriff() As Datenzugriff
         Return New datenzugriff_ora
@@ -132,7 +132,7 @@ End Class
 Public Class DatenzugriffSqlServerTests
     Inherits DatenzugriffTests
     Public Sub New()
-        MyBase.New(1, "Data Source=127.0.0.1,14330;Initial Catalog=meso43.db;User ID=MESO;Password=meso")
+        MyBase.New(1)
     End Sub
     Protected Overrides Function Zugriff() As Datenzugriff
         Return New Datenzugriff

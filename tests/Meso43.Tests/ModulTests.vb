@@ -51,11 +51,17 @@ Public Class ModulTests
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType() Is typ AndAlso f.Visible)
     End Function
 
-    <Fact>
-    Public Sub Start_opens_the_module_of_the_criteria_row()
+    <Theory>
+    <InlineData("1")>
+    <InlineData("2")>
+    Public Sub Start_opens_the_module_of_the_criteria_row_with_its_requester_file_and_reason(ByVal dbart As String)
+        Ini("datenbank", "DB_ART", dbart)
+        Global.Meso43.My.MyProject.Forms.frm_person_suche = Nothing
         Dim f = Starten(Function(s) Not s.Visible)
         Assert.Equal("Programm-Modul:    Personensuche für neue Akte", f.lbl_status.Text)
-        Offen(GetType(frm_person_suche)).Hide()
+        Dim p As frm_person_suche = Offen(GetType(frm_person_suche))
+        Assert.Equal({"Sachbearbeiter", "AZ 100", "Wohngeldantrag"}, {p.txt_nutzer.Text, p.txt_akte.Text, p.txt_grund.Text})
+        p.Hide()
         Assert.Empty(m.Texte)
     End Sub
 
@@ -106,6 +112,9 @@ Public Class ModulTests
         f.btn_prop.PerformClick()
         m.Warten(300)
         Assert.Contains("Eigenschften von Meso.Person", m.Texte.Single())
+        f.txt_dbpwd.Text = "falsch"
+        f.btn_dbtest.PerformClick()
+        Assert.Equal("", f.txt_dbstatus.Text)
         f.Hide()
     End Sub
 
