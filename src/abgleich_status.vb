@@ -25,6 +25,7 @@ Public Class abgleich_status
 
         If g_mesoeinstellungen.mesoproxy <> "" Then
             Webproxy1 = New System.Net.WebProxy(g_mesoeinstellungen.mesoproxy & ":" & CStr(g_mesoeinstellungen.mesoport), True)
+            System.Net.WebRequest.DefaultWebProxy = Webproxy1
         End If
 
         ' The query details must go into the global settings before the comparison call below, and

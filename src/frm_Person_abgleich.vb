@@ -213,8 +213,8 @@ err_:
                                     End If
                                 End If
                                 ' Only the first dwelling marked aktuell fills the address
-                                ' columns. If none is current, those columns stay empty.
-                                anz = pers.wohnungen.Length
+                                ' columns. If none is current, or there are none, those columns stay empty.
+                                If IsNothing(pers.wohnungen) Then anz = 0 Else anz = pers.wohnungen.Length
                                 If anz > 0 Then
                                     For z As Integer = 0 To anz - 1
                                         If IsNothing(pers.wohnungen(z)) = False Then

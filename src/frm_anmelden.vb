@@ -163,7 +163,7 @@ Public Class frm_anmelden
                     Suchpr.likeName = ktr_like_name.Checked
                 End If
                 If ktr_allevnamen_use.Checked Then
-                    Suchpr.likeVornamen = ktr_allevnamen.Checked
+                    Suchpr.alleVornamen = ktr_allevnamen.Checked
                 End If
                 If ktr_alleNamen_use.Checked Then
                     Suchpr.alleNamen = ktr_allenamen.Checked
@@ -183,8 +183,6 @@ Public Class frm_anmelden
                     ' error. -1 asks for a search without house number, and 0 is a valid number.
                     Suchpr.hausnummer = CInt(txt_su_hnr.Text)
                 End If
-                ' This writes likeVornamen again. When both _use boxes are checked, the value from
-                ' ktr_like_vname replaces the one set from ktr_allevnamen.
                 If ktr_like_vname_use.Checked Then
                     Suchpr.likeVornamen = ktr_like_vname.Checked
                 End If
@@ -258,7 +256,7 @@ Public Class frm_anmelden
                                 End If
                             End If
                             ' Adressen aus äktuellen Wohnung
-                            If Not IsNothing(person.wohnungen(0)) Then
+                            If Not IsNothing(person.wohnungen) AndAlso person.wohnungen.Length > 0 AndAlso Not IsNothing(person.wohnungen(0)) Then
                                 meldung = meldung + "  aktuelle: " + person.wohnungen(0).aktuell.ToString() + " Anz WHG: " + person.wohnungen.Length.ToString() + " "
 
                                 If Not IsNothing(person.wohnungen(0).adresse.strasse) Then
@@ -271,11 +269,11 @@ Public Class frm_anmelden
                                     ' 12 and "a" show as "12a".
                                     meldung = meldung + nns(person.wohnungen(0).adresse.hausnummer.ToString() + person.wohnungen(0).adresse.alpha) + "  "
                                 End If
-                                If Not IsNothing(person.wohnungen(0).adresse.strasse.extSchluessel) Then
+                                If Not IsNothing(person.wohnungen(0).adresse.strasse) AndAlso Not IsNothing(person.wohnungen(0).adresse.strasse.extSchluessel) Then
                                     meldung = meldung + nns(person.wohnungen(0).adresse.strasse.extSchluessel) + "  "
                                 End If
 
-                                If Not IsNothing(person.wohnungen(0).adresse.strasse.schluessel) Then
+                                If Not IsNothing(person.wohnungen(0).adresse.strasse) AndAlso Not IsNothing(person.wohnungen(0).adresse.strasse.schluessel) Then
                                     meldung = meldung + nns(person.wohnungen(0).adresse.strasse.schluessel.ToString()) + "  "
                                 End If
 
@@ -433,8 +431,8 @@ err_h:
                             End If
 
 
-                            ' If wohnungen is Nothing, Length throws and the Catch takes over.
-                            cnt = person.wohnungen.Length
+                            ' A person without a wohnungen array lists no dwelling.
+                            If IsNothing(person.wohnungen) Then cnt = 0 Else cnt = person.wohnungen.Length
                             For i = 0 To cnt - 1
                                 If Not IsNothing(person.wohnungen(i)) Then
                                     'schreibe Wohnungen
@@ -456,11 +454,11 @@ err_h:
                                     If Not IsNothing(person.wohnungen(i).adresse.hausnummer) Then
                                         meldung = meldung + nns(person.wohnungen(i).adresse.hausnummer.ToString() + person.wohnungen(i).adresse.alpha) + "  "
                                     End If
-                                    If Not IsNothing(person.wohnungen(i).adresse.strasse.extSchluessel) Then
+                                    If Not IsNothing(person.wohnungen(i).adresse.strasse) AndAlso Not IsNothing(person.wohnungen(i).adresse.strasse.extSchluessel) Then
                                         meldung = meldung + nns(person.wohnungen(i).adresse.strasse.extSchluessel) + "=eS "
                                     End If
 
-                                    If Not IsNothing(person.wohnungen(i).adresse.strasse.schluessel) Then
+                                    If Not IsNothing(person.wohnungen(i).adresse.strasse) AndAlso Not IsNothing(person.wohnungen(i).adresse.strasse.schluessel) Then
                                         meldung = meldung + nns(person.wohnungen(i).adresse.strasse.schluessel.ToString()) + "=S "
                                     End If
 
@@ -471,8 +469,8 @@ err_h:
                                     End If
 
                                 End If
-                                txt_meldung.Text = meldung & vbNewLine
                             Next i
+                            txt_meldung.Text = txt_meldung.Text + meldung & vbNewLine
                         Next person
 
                     Else

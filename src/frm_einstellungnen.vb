@@ -95,8 +95,9 @@ Public Class frm_einstellungnen
                 Array.Sort(strassenliste)
 
                 ' The loop runs 0 To anzahl, which is anzahl+1 slots, so it covers every slot
-                ' including the empty one. Items are appended without clearing, so a second click
-                ' adds the list again.
+                ' including the empty one. The list is cleared first, so a second click does not
+                ' add it again.
+                kmb_strassen.Items.Clear()
                 For index = 0 To anzahl
                     If IsNothing(strassenliste(index)) = False Then
                         kmb_strassen.Items.Add(strassenliste(index))

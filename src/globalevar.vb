@@ -81,7 +81,7 @@ Module globalevar
         test_datum = ""
 
         telefonDatum = wdatum
-        If Not (IsNothing(telefonDatum) Or telefonDatum = "") Then
+        If Not (IsNothing(telefonDatum) Or Convert.ToString(telefonDatum) = "") Then
             If Not IsDate(telefonDatum) Then
                 MsgBox("ungültige Datumsangabe")
             Else
@@ -101,7 +101,7 @@ Module globalevar
         If IsNothing(wert) Then
             nnz = 0
         Else
-            If wert = "" Then
+            If TypeOf wert Is String AndAlso wert = "" Then
                 nnz = 0
             Else
                 nnz = wert

@@ -152,6 +152,7 @@ ERR_Modul:
         ' 1 - Proxy eingestellt
         If g_mesoeinstellungen.mesoproxy <> "" Then
             mesoproxy = New System.Net.WebProxy(g_mesoeinstellungen.mesoproxy & ":" & g_mesoeinstellungen.mesoport, True)
+            System.Net.WebRequest.DefaultWebProxy = mesoproxy
         End If
 
 
@@ -326,9 +327,8 @@ ERR_Modul:
                             row(9) = test_zeichen(nnz(rowx.geburtsname.name1)) 'GebName
                         End If
                     End If
-                    ' Length is read without a Nothing check. A person without a wohnungen array
-                    ' raises an error, the handler runs, and the grid keeps its previous content.
-                    anzw = rowx.wohnungen.Length
+                    ' A person without a wohnungen array keeps the address columns empty.
+                    If IsNothing(rowx.wohnungen) Then anzw = 0 Else anzw = rowx.wohnungen.Length
                     If anzw > 0 Then
 
                         ' Only the first address marked aktuell fills the row. A person without a
@@ -342,17 +342,17 @@ ERR_Modul:
 
 
                                         texterg = "strasse.name"
-                                        If Not IsNothing(rowx.wohnungen(anzz).adresse.strasse.name) Then
+                                        If Not IsNothing(rowx.wohnungen(anzz).adresse.strasse) AndAlso Not IsNothing(rowx.wohnungen(anzz).adresse.strasse.name) Then
                                             row(4) = test_zeichen(nnz(rowx.wohnungen(anzz).adresse.strasse.name))
                                         End If
 
                                         texterg = "strasse.schluessel"
-                                        If Not IsNothing(rowx.wohnungen(anzz).adresse.strasse.extSchluessel) Then
+                                        If Not IsNothing(rowx.wohnungen(anzz).adresse.strasse) AndAlso Not IsNothing(rowx.wohnungen(anzz).adresse.strasse.extSchluessel) Then
 
                                             row(11) = nns(rowx.wohnungen(anzz).adresse.strasse.extSchluessel)
                                         End If
 
-                                        If Not IsNothing(rowx.wohnungen(anzz).adresse.strasse.schluessel) Then
+                                        If Not IsNothing(rowx.wohnungen(anzz).adresse.strasse) AndAlso Not IsNothing(rowx.wohnungen(anzz).adresse.strasse.schluessel) Then
 
                                             row(14) = nns(rowx.wohnungen(anzz).adresse.strasse.schluessel.ToString)
                                         End If
@@ -468,7 +468,7 @@ ERR_Modul:
         Dim result As System.Data.DataTable
 
         Dim row As System.Data.DataRow
-        Dim ewosuche(1) As String
+        Dim ewosuche(0) As String
 
         result = New System.Data.DataTable("Daten")
 
@@ -488,11 +488,12 @@ ERR_Modul:
 
         On Error GoTo ERR_Modul
 
-        ewosuche(1) = ewonr
+        ewosuche(0) = ewonr
 
         ' 1 - Proxy eingestellt
         If g_mesoeinstellungen.mesoproxy <> "" Then
             mesoproxy = New System.Net.WebProxy(g_mesoeinstellungen.mesoproxy & ":" & g_mesoeinstellungen.mesoport, True)
+            System.Net.WebRequest.DefaultWebProxy = mesoproxy
         End If
 
 
@@ -596,9 +597,9 @@ ERR_Modul:
                         End If
                     End If
 
-                    ' Always takes the first address entry, current or not. An empty wohnungen
-                    ' array raises an error here and ends in the handler.
-                    If Not IsNothing(rowx.wohnungen(0)) Then
+                    ' Always takes the first address entry, current or not. A person without
+                    ' one keeps the address columns empty.
+                    If Not IsNothing(rowx.wohnungen) AndAlso rowx.wohnungen.Length > 0 AndAlso Not IsNothing(rowx.wohnungen(0)) Then
                         If Not IsNothing(rowx.wohnungen(0).adresse) Then
                             If Not IsNothing(rowx.wohnungen(0).adresse.strasse) Then
                                 If Not IsNothing(rowx.wohnungen(0).adresse.strasse.name) Then
@@ -715,6 +716,7 @@ ERR_Modul:
         ' 1 - Proxy eingestellt
         If g_mesoeinstellungen.mesoproxy <> "" Then
             mesoproxy = New System.Net.WebProxy(g_mesoeinstellungen.mesoproxy & ":" & g_mesoeinstellungen.mesoport, True)
+            System.Net.WebRequest.DefaultWebProxy = mesoproxy
         End If
 
 
@@ -774,7 +776,7 @@ ERR_Modul:
                     ' addresses follow one another in a single table.
                     For Each rowx In status_view.personen
 
-                        anzw = rowx.wohnungen.Length
+                        If IsNothing(rowx.wohnungen) Then anzw = 0 Else anzw = rowx.wohnungen.Length
                         If anzw > 0 Then
 
                             For anzz = 0 To anzw - 1
@@ -791,7 +793,7 @@ ERR_Modul:
 
 
                                         tabs = "strasse.name"
-                                        If Not IsNothing(rowx.wohnungen(anzz).adresse.strasse.name) Then
+                                        If Not IsNothing(rowx.wohnungen(anzz).adresse.strasse) AndAlso Not IsNothing(rowx.wohnungen(anzz).adresse.strasse.name) Then
                                             row(1) = nns(rowx.wohnungen(anzz).adresse.strasse.name)
                                         End If
                                         '
@@ -886,8 +888,9 @@ ERR_Modul:
                        X509CertificateValidationMode.ChainTrust
         '
         '
-        If g_mesoeinstellungen.mesoport <> 0 Then
+        If g_mesoeinstellungen.mesoproxy <> "" Then
             mesoproxy = New System.Net.WebProxy(g_mesoeinstellungen.mesoproxy & ":" & g_mesoeinstellungen.mesoport, True)
+            System.Net.WebRequest.DefaultWebProxy = mesoproxy
         End If
 
         '

@@ -133,6 +133,7 @@ Public Class ModulTests
         f.txt_ewoid.Text = "1006"
         f.ktr_alle_whg.Checked = True
         f.btn_whg.PerformClick()
+        Assert.Contains("Anzahl Treffer:1", f.txt_meldung.Text)
         Assert.Contains("i= 1", f.txt_meldung.Text)
         Assert.Contains("Kirchplatz", f.txt_meldung.Text)
         f.ktr_like_name.Checked = False
@@ -154,6 +155,17 @@ Public Class ModulTests
         Assert.True(p.WaitForExit(60000))
         Assert.Equal(0, p.ExitCode)
         Assert.Equal("3", CStr(Sql("select count(*) from tmp_meso_ewo_daten where ewo_id in ('1001', '1002') and pcname = '" & g_dbeinstellungen.winnutzer & "'")))
+    End Sub
+
+    <Fact>
+    Public Sub Module_2_asks_the_register_for_every_person_also_after_one_without_dwelling()
+        Global.Meso43.My.MyProject.Forms.frm_Person_abgleich = Nothing
+        Dim f = Global.Meso43.My.MyProject.Forms.frm_Person_abgleich
+        f.Show()
+        f.ewofeld_p(0) = "1007"
+        f.btn_suche.PerformClick()
+        Assert.Equal({"1007", "1001", "1002"}, f.GridMeso.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+        f.Hide()
     End Sub
 
     ''' <summary>

@@ -38,6 +38,16 @@ Public Class PersonSucheTests
     End Sub
 
     <Fact>
+    Public Sub Suche_zeigt_auch_Personen_ohne_Wohnung_und_ohne_Strasse()
+        frm.txt_nname.Text = "Neumann"
+        frm.txt_ort.Text = ""
+        Assert.Empty(Gemeldet(Sub() frm.btn_suchen.PerformClick()))
+        Dim z = Zeilen(frm.grid1).OrderBy(Function(r) CStr(r("EWO-ID"))).ToList()
+        Assert.Equal({"1007", "1008"}, z.Select(Function(r) CStr(r("EWO-ID"))))
+        Assert.Equal({"", "12", "Musterstadt"}, {z(1)("Strasse").ToString(), z(1)("HsNr"), z(1)("Ort")})
+    End Sub
+
+    <Fact>
     Public Sub Suche_ohne_Namen_meldet_es_und_fragt_nicht_an()
         frm.txt_nname.Text = ""
         frm.txt_ort.Text = "Musterstadt"
@@ -52,6 +62,9 @@ Public Class PersonSucheTests
         Dim r = Assert.Single(Zeilen(frm.grid1))
         Assert.Equal("1002", r("EWO-ID"))
         Assert.Equal("Erika", r("Vorname"))
+        frm.txt_ewonr.Text = "1007"
+        Assert.Empty(Gemeldet(Sub() frm.btn_ewo.PerformClick()))
+        Assert.Equal("1007", Assert.Single(Zeilen(frm.grid1))("EWO-ID"))
     End Sub
 
     <Fact>
@@ -75,5 +88,13 @@ Public Class PersonSucheTests
         Dim z = Zeilen(frm.Grid_Adresse)
         Assert.Equal({"0", "1"}, z.Select(Function(r) CStr(r("Index"))))
         Assert.Equal({"alt", "aktuell"}, z.Select(Function(r) CStr(r("Status"))))
+        dt.Rows.Add("1007")
+        dt.Rows.Add("1008")
+        For i = 1 To 2
+            Dim zeile = i
+            Assert.Empty(Gemeldet(Sub() GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.grid1, {New DataGridViewCellEventArgs(0, zeile)})))
+        Next
+        Dim a = Assert.Single(Zeilen(frm.Grid_Adresse))
+        Assert.Equal({"", "Musterstadt"}, {a("Strasse").ToString(), a("Ort")})
     End Sub
 End Class
