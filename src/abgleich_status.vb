@@ -79,7 +79,7 @@ L0:
         btn_abgleich.Select()
 
         txt_packet.Text = 1
-        Version.Text = "Version vom 29.03.2023"
+        Version.Text = VersionsDatum
 
         txt_akte.Text = "123"
         txt_grund.Text = "Abgleich"

@@ -65,7 +65,7 @@ Public Class frm_Daten_abgleich
     Private Sub frm_Daten_abgleich_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         opt_ort.Checked = True
         opt_strasse.Checked = True
-        Version.Text = "Version vom 29.03.2023"
+        Version.Text = VersionsDatum
         txt_akte.Text = "123"
         txt_grund.Text = "Abgleich"
 

@@ -47,7 +47,7 @@ Public Class frm_Person_abgleich
         ' stay empty.
         On Error GoTo err_
 
-        Version.Text = "Version vom 29.03.2023"
+        Version.Text = VersionsDatum
 
 
         ' The column order must match pdatenfeld columns 0-7 and the width settings below.

@@ -149,7 +149,7 @@ L0:
 
     Private Sub frm_Person_zuordnen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error GoTo L0
-        Version.Text = "Version vom 29.03.2023"
+        Version.Text = VersionsDatum
 
         dt.Columns.Add("EWO-ID", GetType(String))
         dt.Columns.Add("Name", GetType(String))

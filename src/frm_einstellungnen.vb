@@ -145,7 +145,7 @@ fehlerabfrage:
         ' A value above 2 throws, and Load has no error handler.
         kmb_dbart.SelectedIndex = g_dbeinstellungen.dbart - 1
         txt_ewo_status.Text = "Protokoll: " & ServicePointManager.SecurityProtocol.ToString
-        Version.Text = "Version vom 29.03.2023"
+        Version.Text = VersionsDatum
 
     End Sub
 

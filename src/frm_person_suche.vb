@@ -5,7 +5,7 @@
 Public Class frm_person_suche
 
     Private Sub frm_person_suche_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Version.Text = "Version vom 29.03.2023"
+        Version.Text = VersionsDatum
         If g_dbeinstellungen.dbart = 1 Then
             Dim m1 As New Datenzugriff
             m1.load_mssql_abgleich(5)

@@ -29,8 +29,7 @@ Public Class startform
         bild_ini_gruen.Visible = False
         bild_ini_fehler.Visible = False
         bild_db_fehler.Visible = False
-        ' Keep in step with the version text written to the log in einstellungen_laden.
-        Version.Text = "Version vom 29.03.2023"
+        Version.Text = VersionsDatum
 
     End Sub
     ''' <summary>
@@ -47,7 +46,7 @@ Public Class startform
         ' Timer1_Tick still starts the database check afterwards.
         On Error GoTo ini_fehler
         log.log_loeschen()
-        log.LogMessage("Programm Version vom 29.03.2023 gestartet lese Einstellungen Zeit: " & Now())
+        log.LogMessage("Programm " & VersionsDatum & " gestartet lese Einstellungen Zeit: " & Now())
         meso_einstellungen.Pfad = Application.StartupPath + "\Einstellungen_meso.ini"
         g_mesoeinstellungen.mesoproxy = meso_einstellungen.WertLesen("meso", "PROXY", "", 1024)
         g_mesoeinstellungen.mesonutzer = meso_einstellungen.WertLesen("meso", "MESO_NUTZER", "", 1024)
