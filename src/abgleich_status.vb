@@ -21,11 +21,11 @@ Public Class abgleich_status
         End If
         lbl_fertig.Visible = False
 
-        Dim Webproxy1 As System.Net.WebProxy
+        Dim mesoproxy As System.Net.WebProxy
 
         If g_mesoeinstellungen.mesoproxy <> "" Then
-            Webproxy1 = New System.Net.WebProxy(g_mesoeinstellungen.mesoproxy & ":" & CStr(g_mesoeinstellungen.mesoport), True)
-            System.Net.WebRequest.DefaultWebProxy = Webproxy1
+            mesoproxy = New System.Net.WebProxy(g_mesoeinstellungen.mesoproxy & ":" & g_mesoeinstellungen.mesoport, True)
+            System.Net.WebRequest.DefaultWebProxy = mesoproxy
         End If
 
         ' The query details must go into the global settings before the comparison call below, and

@@ -73,7 +73,7 @@ Public Class frm_anmelden
         ' -1 preselects a search without house number, as Label12 explains. The number is
         ' converted to the string "-1".
         txt_su_hnr.Text = -1
-        Version.Text = "Version vom 29.03.2023"
+        Version.Text = VersionsDatum
     End Sub
     Private Sub btn_64_Click(sender As System.Object, e As System.EventArgs)
         Dim s As New base64
@@ -83,8 +83,8 @@ Public Class frm_anmelden
     Private Sub btn_1_Click(sender As System.Object, e As System.EventArgs) Handles btn_1.Click
 
         ' ServicePointManager settings apply to the whole process, so each click sets them again
-        ' before building the client. The protocol is given as a raw enum value.
-        ServicePointManager.SecurityProtocol = DirectCast(3072, SecurityProtocolType)
+        ' before building the client.
+        ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         ServicePointManager.ServerCertificateValidationCallback =
            AddressOf customCertValidation
         txt_meldung.Text = ""
@@ -133,7 +133,7 @@ Public Class frm_anmelden
         Dim meldung
         Dim f(0) As String
         'Verbindung SSL 
-        ServicePointManager.SecurityProtocol = DirectCast(3072, SecurityProtocolType)
+        ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         ServicePointManager.ServerCertificateValidationCallback =
            AddressOf customCertValidation
         txt_meldung.Text = ""
@@ -322,7 +322,7 @@ Public Class frm_anmelden
         On Error GoTo err_h
 
         'Verbindung SSL 
-        ServicePointManager.SecurityProtocol = DirectCast(3072, SecurityProtocolType)
+        ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         ServicePointManager.ServerCertificateValidationCallback =
            AddressOf customCertValidation
 
@@ -368,7 +368,7 @@ err_h:
         Dim meldung
         Dim f(0) As String
         'Verbindung SSL 
-        ServicePointManager.SecurityProtocol = DirectCast(3072, SecurityProtocolType)
+        ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         ServicePointManager.ServerCertificateValidationCallback =
            AddressOf customCertValidation
         txt_meldung.Text = ""
