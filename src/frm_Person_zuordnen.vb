@@ -271,7 +271,7 @@ L0:
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_ewo_weg.Click
+    Private Sub btn_ewo_weg_Click(sender As Object, e As EventArgs) Handles btn_ewo_weg.Click
         Dim pid As Integer, zeile As String
 
         Dim fb = MsgBox("Wollen Sie diese EWO-Nr wirklich löschen?", vbQuestion + vbYesNo, "Löschbestätigung EWO-Nr")

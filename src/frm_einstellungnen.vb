@@ -20,7 +20,7 @@ Public Class frm_einstellungnen
         Return errors = SslPolicyErrors.None
     End Function
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_ewotest.Click
+    Private Sub btn_ewotest_Click(sender As Object, e As EventArgs) Handles btn_ewotest.Click
         g_mesoeinstellungen.mesourl = txt_ewourl.Text
 
         Dim client As New Meso43.MesoWebService43Client
@@ -123,7 +123,7 @@ fehlerabfrage:
     End Sub
 
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frm_einstellungnen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         startform.Visible = False
 
         txt_ewonutzer.Text = g_mesoeinstellungen.mesonutzer
