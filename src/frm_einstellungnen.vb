@@ -229,7 +229,6 @@ fehlerabfrage:
 
         Dim meso_suchprofil As New Meso43.suchprofilPerson
         erg = New Meso43.suchergebnisPerson
-        Dim feldliste(0) As String
         Dim ergtext As String
         Cursor.Current = Cursors.WaitCursor
 
@@ -322,7 +321,7 @@ fehlerabfrage:
     Private Sub btn_prop_Click(sender As Object, e As EventArgs) Handles btn_prop.Click
         ' mesoperson is used only for its type. The settings lines below do not affect the
         ' reflection output.
-        Dim n As Object, anzahl As Integer, client As New Meso43.MesoWebService43Client, mand(99) As Meso43.mandant, erg As String, mesoperson As New Meso43.person
+        Dim n As Object, anzahl As Integer, client As New Meso43.MesoWebService43Client, erg As String, mesoperson As New Meso43.person
 
         System.Net.ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
 

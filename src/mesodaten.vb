@@ -46,15 +46,10 @@ Public Class mesodaten
         Function Test_Meso()
             Dim service As New Meso43.MesoWebService43Client
             Dim mesoproxy As System.Net.WebProxy
-            Dim fertig As Boolean
-            Dim result As System.Data.DataTable
-            Dim row As System.Data.DataRow
-            Dim ixAbdruck() As Long
             Dim abf_view As New Meso43.suchprofilPerson ' Prof
             Dim status_view As New Meso43.suchergebnisPerson 'Erg
 
 
-            ReDim ixAbdruck(1)
 
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
@@ -78,7 +73,6 @@ Public Class mesodaten
                              X509CertificateValidationMode.ChainTrust
 
             On Error GoTo ERR_Modul
-            ixAbdruck(1) = 1
             ' 1 - Proxy eingestellt
             If g_mesoeinstellungen.mesoproxy <> "" Then
                 mesoproxy = New System.Net.WebProxy(g_mesoeinstellungen.mesoproxy & ":" & g_mesoeinstellungen.mesoport, True)
@@ -87,7 +81,6 @@ Public Class mesodaten
 
             abf_view.mandant = g_mesoeinstellungen.mesomandant
 
-            fertig = False
 
 
             ' "00" is the only status treated as success, the same rule the search functions use.
@@ -120,7 +113,6 @@ ERR_Modul:
         Dim rowx As Meso43.person
 
 
-        Dim fertig As Boolean
         Dim result As System.Data.DataTable
 
         Dim row As System.Data.DataRow
@@ -129,7 +121,6 @@ ERR_Modul:
         Dim ewosuche(0) As String
 
         Dim status As String
-        Dim s5 As Integer
 
         Dim texterg As String
         result = New System.Data.DataTable("Daten")
@@ -221,7 +212,6 @@ ERR_Modul:
             OperationContext.Current.OutgoingMessageProperties(HttpRequestMessageProperty.Name) = requestMessage
 
 
-        fertig = False
 
         status_view = service.abfragePerson(abf_view)
 
@@ -254,8 +244,6 @@ ERR_Modul:
         Dim anzz As Integer
         Dim anzw As Integer
 
-        Dim i As Integer
-        Dim mesofehler As New schreibe_log
 
         ' Stored before the status check, so g_Datenabfrage always holds the latest reply,
         ' including failures.
@@ -464,7 +452,6 @@ ERR_Modul:
         Dim status_view As New Meso43.suchergebnisPerson
         Dim rowx As Meso43.person
 
-        Dim fertig As Boolean
         Dim result As System.Data.DataTable
 
         Dim row As System.Data.DataRow
@@ -684,10 +671,8 @@ ERR_Modul:
         Dim abf_view As New Meso43.suchprofilPerson 'SuchprofilPerson
         Dim status_view As New Meso43.suchergebnisPerson
         Dim rowx As Meso43.person
-        Dim fertig As Boolean
         Dim result As System.Data.DataTable
         Dim anzw As Integer
-        Dim tabs As String
         Dim anzz As Integer
         Dim row As System.Data.DataRow
         Dim ewosuche(0) As String
@@ -792,19 +777,16 @@ ERR_Modul:
                                     If Not IsNothing(rowx.wohnungen(anzz).adresse) Then
 
 
-                                        tabs = "strasse.name"
                                         If Not IsNothing(rowx.wohnungen(anzz).adresse.strasse) AndAlso Not IsNothing(rowx.wohnungen(anzz).adresse.strasse.name) Then
                                             row(1) = nns(rowx.wohnungen(anzz).adresse.strasse.name)
                                         End If
                                         '
 
-                                        tabs = "hausnummer"
                                         If Not IsNothing(rowx.wohnungen(anzz).adresse.hausnummer) Then
                                             row(2) = nns(rowx.wohnungen(anzz).adresse.hausnummer.ToString & rowx.wohnungen(anzz).adresse.alpha)
 
                                         End If
 
-                                        tabs = "ort.name"
                                         If Not IsNothing(rowx.wohnungen(anzz).adresse.ort) Then
                                             If Not IsNothing(rowx.wohnungen(anzz).adresse.ort.name) Then
                                                 row(3) = nns(rowx.wohnungen(anzz).adresse.ort.name)
@@ -871,7 +853,6 @@ ERR_Modul:
         Dim service As New Meso43.MesoWebService43Client
         Dim abf_view As New Meso43.suchprofilPerson
         Dim status_view As New Meso43.suchergebnisPerson
-        Dim eintrag As Long
 
         On Error GoTo ERR_Modul
 
@@ -941,7 +922,6 @@ ERR_Modul:
         End If
         ' The result defaults to "0". Callers get this when no person matches or the reply status
         ' is not "00".
-        eintrag = 0
 
         '
         datenabgleich = "0"
