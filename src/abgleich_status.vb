@@ -38,11 +38,11 @@ Public Class abgleich_status
 
         ' dbart 1 selects the MSSQL path; any other value selects Oracle.
         If g_dbeinstellungen.dbart = 1 Then
-            Dim test As New Datenzugriff
-            test.abgleich_mssql(1)
+            Dim dz As New Datenzugriff
+            dz.abgleich_mssql(1)
         Else
-            Dim test As New datenzugriff_ora
-            test.abgleich_oracle(1)
+            Dim dz As New datenzugriff_ora
+            dz.abgleich_oracle(1)
         End If
         Exit Sub
 L0:
@@ -85,11 +85,11 @@ L0:
         txt_grund.Text = "Abgleich"
 
         If g_dbeinstellungen.dbart = 1 Then
-            Dim test As New Datenzugriff
-            test.load_mssql_abgleich(1)
+            Dim dz As New Datenzugriff
+            dz.load_mssql_abgleich(1)
         Else
-            Dim test As New datenzugriff_ora
-            test.load_oracle_abgleich(1)
+            Dim dz As New datenzugriff_ora
+            dz.load_oracle_abgleich(1)
         End If
 
     End Sub

@@ -75,9 +75,9 @@ Public Class frm_Daten_abgleich
             db_zugriff.load_mssql_abgleich(3)
 
         Else
-            Dim db_zugriff1 As New datenzugriff_ora
+            Dim db_zugriff As New datenzugriff_ora
 
-            db_zugriff1.load_oracle_abgleich(3)
+            db_zugriff.load_oracle_abgleich(3)
 
         End If
 

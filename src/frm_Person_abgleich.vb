@@ -62,13 +62,13 @@ Public Class frm_Person_abgleich
 
         ' A dbart of 1 uses Datenzugriff. Any other value uses datenzugriff_ora.
         If g_dbeinstellungen.dbart = 1 Then
-            Dim d1 As New Datenzugriff()
-            d1.load_mssql_abgleich(2)
-            d1.load_pers_abgleich()
+            Dim dz As New Datenzugriff()
+            dz.load_mssql_abgleich(2)
+            dz.load_pers_abgleich()
         Else
-            Dim d1 As New datenzugriff_ora()
-            d1.load_oracle_abgleich(2)
-            d1.load_pers_abgleich()
+            Dim dz As New datenzugriff_ora()
+            dz.load_oracle_abgleich(2)
+            dz.load_pers_abgleich()
         End If
         ' When anz_treffer is 0, no rows are added and the grid shows only headers.
         For s = 0 To anz_treffer - 1
@@ -107,14 +107,14 @@ err_:
 
     Private Sub btn_suche_Click(sender As Object, e As EventArgs) Handles btn_suche.Click
 
-        Dim m1 As New Meso43.MesoWebService43Client()
-        Dim sp1 As New Meso43.suchprofilPerson
-        Dim s1 As New Meso43.suchergebnisPerson
+        Dim client As New Meso43.MesoWebService43Client()
+        Dim meso_suchprofil As New Meso43.suchprofilPerson
+        Dim erg As New Meso43.suchergebnisPerson
         Dim dtnew As New DataTable("Datenewo")
         Dim drnew As DataRow
         Dim pers As Meso43.person
         Dim anz As Integer
-        Dim ein(0) As String
+        Dim ewosuche(0) As String
 
         ' get_sql reads these cells by index (0-12), so the order here must not change.
         dtnew.Columns.Add("EWO-ID", GetType(String))
@@ -141,46 +141,46 @@ err_:
         Try
             ' The header property added inside this scope goes with every abfragePerson call in
             ' the loop.
-            Using (New System.ServiceModel.OperationContextScope(m1.InnerChannel))
+            Using (New System.ServiceModel.OperationContextScope(client.InnerChannel))
                 Dim requestMessage As New System.ServiceModel.Channels.HttpRequestMessageProperty()
                 requestMessage.Headers.Add("X-username", g_mesoeinstellungen.mesonutzer64)
                 requestMessage.Headers.Add("X-password", g_mesoeinstellungen.mesopwd64)
                 System.ServiceModel.OperationContext.Current.OutgoingMessageProperties(System.ServiceModel.Channels.HttpRequestMessageProperty.Name) = requestMessage
 
-                sp1.mandant = g_mesoeinstellungen.mesomandant
+                meso_suchprofil.mandant = g_mesoeinstellungen.mesomandant
 
                 ' Sends one registry request per local person, using its EWO-ID (eoms) and name.
                 For p As Integer = 0 To anz_treffer - 1
-                    ein(0) = ewofeld_p(p)
-                    sp1.eoms = ein
-                    sp1.mandant = g_mesoeinstellungen.mesomandant
-                    sp1.alleWohnungenInnerhalb = False
-                    sp1.likeVornamen = False
-                    sp1.hausnummer = -1
-                    sp1.alleNamen = False
-                    sp1.alleVornamen = False
-                    sp1.likeOrt = True
-                    sp1.likeStrasse = True
-                    sp1.likeName = True
-                    sp1.name = pdatenfeld(p, 1)
+                    ewosuche(0) = ewofeld_p(p)
+                    meso_suchprofil.eoms = ewosuche
+                    meso_suchprofil.mandant = g_mesoeinstellungen.mesomandant
+                    meso_suchprofil.alleWohnungenInnerhalb = False
+                    meso_suchprofil.likeVornamen = False
+                    meso_suchprofil.hausnummer = -1
+                    meso_suchprofil.alleNamen = False
+                    meso_suchprofil.alleVornamen = False
+                    meso_suchprofil.likeOrt = True
+                    meso_suchprofil.likeStrasse = True
+                    meso_suchprofil.likeName = True
+                    meso_suchprofil.name = pdatenfeld(p, 1)
                     ' The requesting user, file number and reason are set only when this setting
                     ' is on. Otherwise they keep their previous or default values.
                     If g_mesoeinstellungen.meso_suchgrund = True Then
-                        sp1.verfahrensnutzer = txt_nutzer.Text
-                        sp1.aktenzeichen = txt_akte.Text
-                        sp1.grundDerAnfrage = txt_grund.Text
+                        meso_suchprofil.verfahrensnutzer = txt_nutzer.Text
+                        meso_suchprofil.aktenzeichen = txt_akte.Text
+                        meso_suchprofil.grundDerAnfrage = txt_grund.Text
                     End If
 
 
-                    s1 = m1.abfragePerson(sp1)
+                    erg = client.abfragePerson(meso_suchprofil)
                     ' Each request overwrites the status text, so only the last person's result
                     ' stays visible.
-                    txt_status.Text = "Status:" + s1.ergebnisstatus + " - " + s1.ergebnistext + " - " + s1.zusatzinformationen
+                    txt_status.Text = "Status:" + erg.ergebnisstatus + " - " + erg.ergebnistext + " - " + erg.zusatzinformationen
                     ' Only status "00" adds rows. Any other status adds nothing for that person.
-                    If s1.ergebnisstatus = "00" Then
-                        If IsNothing(s1.personen) = False Then
-                            txt_status.Text = " Anzahl Treffer:" + CStr(s1.personen.Length)
-                            For Each pers In s1.personen
+                    If erg.ergebnisstatus = "00" Then
+                        If IsNothing(erg.personen) = False Then
+                            txt_status.Text = " Anzahl Treffer:" + CStr(erg.personen.Length)
+                            For Each pers In erg.personen
                                 drnew = dtnew.NewRow()
                                 If IsNothing(pers.eom) = False Then
                                     drnew.Item(0) = nns(pers.eom)
@@ -304,7 +304,7 @@ err_:
     End Function
 
     Private Sub btn_uebernahme_Click(sender As Object, e As EventArgs) Handles btn_uebernahme.Click
-        Dim s1 As String
+        Dim sql As String
         Dim s
 
         ' An error stops the remaining inserts and shows its message. Statements already sent are
@@ -319,25 +319,25 @@ err_:
         End If
 
         If g_dbeinstellungen.dbart = 1 Then
-            Dim d1 As New Datenzugriff()
+            Dim dz As New Datenzugriff()
             ' Earlier rows for this workstation user are removed first, so the table holds only
             ' this transfer. Rows with other pcname values are kept.
-            s1 = "delete from tmp_meso_ewo_daten where pcname='" + sql_text(g_dbeinstellungen.winnutzer) + "'"
-            d1.schreibe_sql(s1)
+            sql = "delete from tmp_meso_ewo_daten where pcname='" + sql_text(g_dbeinstellungen.winnutzer) + "'"
+            dz.schreibe_sql(sql)
 
 
             For s = 0 To GridMeso.Rows.Count - 1
-                s1 = get_sql(s)
-                d1.schreibe_sql(s1)
+                sql = get_sql(s)
+                dz.schreibe_sql(sql)
             Next
         Else
-            Dim d1 As New datenzugriff_ora()
-            s1 = "delete from tmp_meso_ewo_daten where pcname='" + sql_text(g_dbeinstellungen.winnutzer) + "'"
-            d1.schreibe_sql(s1)
+            Dim dz As New datenzugriff_ora()
+            sql = "delete from tmp_meso_ewo_daten where pcname='" + sql_text(g_dbeinstellungen.winnutzer) + "'"
+            dz.schreibe_sql(sql)
 
             For s = 0 To GridMeso.Rows.Count - 1
-                s1 = get_sql(s)
-                d1.schreibe_sql(s1)
+                sql = get_sql(s)
+                dz.schreibe_sql(sql)
             Next
         End If
         End

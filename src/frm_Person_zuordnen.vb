@@ -166,11 +166,11 @@ L0:
         dt.Columns.Add("Kennz", GetType(String))
         dt.Columns.Add("Pnr", GetType(String))
         If g_dbeinstellungen.dbart = 1 Then
-            Dim m1 As New Datenzugriff
-            m1.load_mssql_abgleich(4)
+            Dim dz As New Datenzugriff
+            dz.load_mssql_abgleich(4)
         Else
-            Dim m1 As New datenzugriff_ora
-            m1.load_oracle_abgleich(4)
+            Dim dz As New datenzugriff_ora
+            dz.load_oracle_abgleich(4)
         End If
         Exit Sub
 L0:

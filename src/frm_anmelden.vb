@@ -131,7 +131,7 @@ Public Class frm_anmelden
     Private Sub btn_einfach_Click(sender As System.Object, e As System.EventArgs) Handles btn_einfach.Click
 
         Dim meldung
-        Dim f(0) As String
+        Dim ewosuche(0) As String
         'Verbindung SSL 
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         ServicePointManager.ServerCertificateValidationCallback =
@@ -194,8 +194,8 @@ Public Class frm_anmelden
                 Suchpr.strasse = txt_su_strasse.Text
                 ' eoms is sent as a one-element array holding the id text from txt_ewoid.
                 If Not IsNothing(txt_ewoid.Text) Then
-                    f(0) = txt_ewoid.Text
-                    Suchpr.eoms = f
+                    ewosuche(0) = txt_ewoid.Text
+                    Suchpr.eoms = ewosuche
                 End If
 
                 Suchpr.ort = txt_su_ort.Text
@@ -366,7 +366,7 @@ err_h:
     Private Sub btn_whg_Click(sender As System.Object, e As System.EventArgs) Handles btn_whg.Click
 
         Dim meldung
-        Dim f(0) As String
+        Dim ewosuche(0) As String
         'Verbindung SSL 
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         ServicePointManager.ServerCertificateValidationCallback =
@@ -405,8 +405,8 @@ err_h:
 
 
                 If Not IsNothing(txt_ewoid.Text) Then
-                    f(0) = txt_ewoid.Text
-                    Suchpr.eoms = f
+                    ewosuche(0) = txt_ewoid.Text
+                    Suchpr.eoms = ewosuche
                 End If
 
                 GetPropertyValues(Suchpr)

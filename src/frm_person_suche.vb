@@ -7,11 +7,11 @@ Public Class frm_person_suche
     Private Sub frm_person_suche_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Version.Text = VersionsDatum
         If g_dbeinstellungen.dbart = 1 Then
-            Dim m1 As New Datenzugriff
-            m1.load_mssql_abgleich(5)
+            Dim dz As New Datenzugriff
+            dz.load_mssql_abgleich(5)
         Else
-            Dim m1 As New datenzugriff_ora
-            m1.load_oracle_abgleich(5)
+            Dim dz As New datenzugriff_ora
+            dz.load_oracle_abgleich(5)
         End If
     End Sub
 

@@ -77,15 +77,13 @@ Module globalevar
     ''' or a Date. Only invalid non-empty input shows the message box.
     ''' </summary>
     Public Function test_datum(ByVal wdatum As Object)
-        Dim telefonDatum As Object
         test_datum = ""
 
-        telefonDatum = wdatum
-        If Not (IsNothing(telefonDatum) Or Convert.ToString(telefonDatum) = "") Then
-            If Not IsDate(telefonDatum) Then
+        If Not (IsNothing(wdatum) Or Convert.ToString(wdatum) = "") Then
+            If Not IsDate(wdatum) Then
                 MsgBox("ungültige Datumsangabe")
             Else
-                test_datum = CDate(telefonDatum)
+                test_datum = CDate(wdatum)
             End If
         End If
 

@@ -38,7 +38,7 @@ Public Class startform
     ''' </summary>
     Private Sub einstellungen_laden()
         Dim meso_einstellungen As New lese_einstellungen
-        Dim einstellungname As Object
+        Dim einstellungwert As Object
         Dim verbindung As String
         Dim nutzer64 As New base64
         Dim pwdpos As Integer
@@ -67,81 +67,81 @@ Public Class startform
         g_dbeinstellungen.dbart = meso_einstellungen.WertLesen("datenbank", "DB_ART", "", 1024)
         g_dbeinstellungen.dbport = meso_einstellungen.WertLesen("datenbank", "DB_PORT", "", 1024)
         g_dbeinstellungen.winnutzer = UCase(GetUserName())
-        einstellungname = meso_einstellungen.WertLesen("meso_testen", "Testen", "", 1024)
+        einstellungwert = meso_einstellungen.WertLesen("meso_testen", "Testen", "", 1024)
         ' A value of -999 falls back to the default given here; any other value is assigned as
         ' read.
-        If einstellungname = -999 Then
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesotest = False
 
         Else
-            g_mesoeinstellungen.mesotest = einstellungname
+            g_mesoeinstellungen.mesotest = einstellungwert
 
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_testen", "Art", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_testen", "Art", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesoart = 1
 
         Else
-            g_mesoeinstellungen.mesoart = einstellungname
+            g_mesoeinstellungen.mesoart = einstellungwert
 
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_testen", "TimerON", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_testen", "TimerON", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesoTimerON = 0
 
         Else
-            g_mesoeinstellungen.mesoTimerON = einstellungname
+            g_mesoeinstellungen.mesoTimerON = einstellungwert
 
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_suche", "AlleNamen", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_suche", "AlleNamen", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesoalleNamen = 0
 
         Else
-            g_mesoeinstellungen.mesoalleNamen = einstellungname
+            g_mesoeinstellungen.mesoalleNamen = einstellungwert
 
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_suche", "AlleVornamen", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_suche", "AlleVornamen", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesoalleVorNamen = 0
         Else
-            g_mesoeinstellungen.mesoalleVorNamen = einstellungname
+            g_mesoeinstellungen.mesoalleVorNamen = einstellungwert
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_suche", "AlleWHG", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_suche", "AlleWHG", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesoalleWHG = 0
         Else
-            g_mesoeinstellungen.mesoalleWHG = einstellungname
+            g_mesoeinstellungen.mesoalleWHG = einstellungwert
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_suche", "LikeNamen", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_suche", "LikeNamen", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesolikeNamen = 0
         Else
-            g_mesoeinstellungen.mesolikeNamen = einstellungname
+            g_mesoeinstellungen.mesolikeNamen = einstellungwert
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_suche", "LikeVorNamen", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_suche", "LikeVorNamen", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesolikeVorNamen = 0
         Else
-            g_mesoeinstellungen.mesolikeVorNamen = einstellungname
+            g_mesoeinstellungen.mesolikeVorNamen = einstellungwert
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_suche", "LikeStrassen", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_suche", "LikeStrassen", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesolikeStrassen = 0
         Else
-            g_mesoeinstellungen.mesolikeStrassen = einstellungname
+            g_mesoeinstellungen.mesolikeStrassen = einstellungwert
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_suche", "LikeOrt", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_suche", "LikeOrt", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.mesolikeOrt = 0
         Else
-            g_mesoeinstellungen.mesolikeOrt = einstellungname
+            g_mesoeinstellungen.mesolikeOrt = einstellungwert
         End If
-        einstellungname = meso_einstellungen.WertLesen("meso_suche", "SuchGrund", "", 1024)
-        If einstellungname = -999 Then
+        einstellungwert = meso_einstellungen.WertLesen("meso_suche", "SuchGrund", "", 1024)
+        If einstellungwert = -999 Then
             g_mesoeinstellungen.meso_suchgrund = False
         Else
-            g_mesoeinstellungen.meso_suchgrund = einstellungname
+            g_mesoeinstellungen.meso_suchgrund = einstellungwert
         End If
 
         ' Type 1 builds a SQL Server string from DB_SERVER and DB_Datenbank. Any other type uses
