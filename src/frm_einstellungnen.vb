@@ -8,7 +8,7 @@ Imports System.ServiceModel.Security
 Imports System.ServiceModel.Dispatcher
 Public Class frm_einstellungnen
 
-    Public Function AcceptAllCertifications(ByVal sender As Object, ByVal certification As System.Security.Cryptography.X509Certificates.X509Certificate, ByVal chain As System.Security.Cryptography.X509Certificates.X509Chain, ByVal sslPolicyErrors As System.Net.Security.SslPolicyErrors) As Boolean
+    Public Function AcceptValidCertificates(ByVal sender As Object, ByVal certification As System.Security.Cryptography.X509Certificates.X509Certificate, ByVal chain As System.Security.Cryptography.X509Certificates.X509Chain, ByVal sslPolicyErrors As System.Net.Security.SslPolicyErrors) As Boolean
         Return sslPolicyErrors = System.Net.Security.SslPolicyErrors.None
     End Function
 
@@ -38,9 +38,9 @@ Public Class frm_einstellungnen
         ' ServicePointManager settings apply to the whole process, so every later HTTPS call uses
         ' this protocol and callback.
         System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf Me.customCertValidation
-        ' This assignment replaces the one above, so AcceptAllCertifications is the callback in
+        ' This assignment replaces the one above, so AcceptValidCertificates is the callback in
         ' effect. Both accept a certificate only when there are no SSL policy errors.
-        System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
+        System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptValidCertificates
         ' ChainTrust governs how WCF validates the service certificate. This is separate from the
         ' ServicePointManager callback.
         client.ClientCredentials.ServiceCertificate.Authentication.CertificateValidationMode = X509CertificateValidationMode.ChainTrust
@@ -239,7 +239,7 @@ fehlerabfrage:
 
 
         System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf Me.customCertValidation
-        System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
+        System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptValidCertificates
         client.ClientCredentials.ServiceCertificate.Authentication.CertificateValidationMode = X509CertificateValidationMode.ChainTrust
 
 

@@ -29,7 +29,7 @@ Public Class mesodaten
         ''' SslPolicyErrors.None. This is the callback left in effect, because it is assigned after
         ''' customCertValidation.
         ''' </summary>
-        Function AcceptAllCertifications(
+        Function AcceptValidCertificates(
   ByVal sender As Object,
   ByVal certification As System.Security.Cryptography.X509Certificates.X509Certificate,
   ByVal chain As System.Security.Cryptography.X509Certificates.X509Chain,
@@ -65,7 +65,7 @@ Public Class mesodaten
            New System.Net.Security.RemoteCertificateValidationCallback(AddressOf customCertValidation)
 
             System.Net.ServicePointManager.ServerCertificateValidationCallback =
-    New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptAllCertifications)
+    New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptValidCertificates)
 
             ' Applies to the service certificate at WCF message level, separate from the TLS
             ' callback above. The certificate must chain to a trusted root.
@@ -133,7 +133,7 @@ ERR_Modul:
         System.Net.ServicePointManager.ServerCertificateValidationCallback =
      New System.Net.Security.RemoteCertificateValidationCallback(AddressOf customCertValidation)
         System.Net.ServicePointManager.ServerCertificateValidationCallback =
-      New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptAllCertifications)
+      New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptValidCertificates)
 
         service.ClientCredentials.ServiceCertificate.Authentication.CertificateValidationMode =
    X509CertificateValidationMode.ChainTrust
@@ -468,7 +468,7 @@ ERR_Modul:
         System.Net.ServicePointManager.ServerCertificateValidationCallback =
         New System.Net.Security.RemoteCertificateValidationCallback(AddressOf customCertValidation)
         System.Net.ServicePointManager.ServerCertificateValidationCallback =
-    New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptAllCertifications)
+    New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptValidCertificates)
 
         service.ClientCredentials.ServiceCertificate.Authentication.CertificateValidationMode =
        X509CertificateValidationMode.ChainTrust
@@ -691,7 +691,7 @@ ERR_Modul:
         New System.Net.Security.RemoteCertificateValidationCallback(AddressOf customCertValidation)
 
         System.Net.ServicePointManager.ServerCertificateValidationCallback =
-    New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptAllCertifications)
+    New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptValidCertificates)
 
         service.ClientCredentials.ServiceCertificate.Authentication.CertificateValidationMode =
        X509CertificateValidationMode.ChainTrust
@@ -863,7 +863,7 @@ ERR_Modul:
         System.Net.ServicePointManager.ServerCertificateValidationCallback =
                      New System.Net.Security.RemoteCertificateValidationCallback(AddressOf customCertValidation)
         System.Net.ServicePointManager.ServerCertificateValidationCallback =
-            New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptAllCertifications)
+            New System.Net.Security.RemoteCertificateValidationCallback(AddressOf AcceptValidCertificates)
 
         service.ClientCredentials.ServiceCertificate.Authentication.CertificateValidationMode =
                        X509CertificateValidationMode.ChainTrust
