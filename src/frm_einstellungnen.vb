@@ -53,9 +53,9 @@ Public Class frm_einstellungnen
         ' text.
         On Error GoTo fehlerabfrage
 
-        Dim myHPWebProxy As WebProxy
+        Dim mesoproxy As WebProxy
         If txt_ewoproxy.Text <> "" Then
-            myHPWebProxy = New WebProxy(txt_ewoproxy.Text & ":" & txt_ewoport.Text, True)
+            mesoproxy = New WebProxy(txt_ewoproxy.Text & ":" & txt_ewoport.Text, True)
         End If
         Using scope As New OperationContextScope(client.InnerChannel)
             Dim requestMessage As New HttpRequestMessageProperty()
@@ -246,9 +246,9 @@ fehlerabfrage:
         ' Proxy nicht verwenden ....
 
         On Error GoTo fehlerabfrage
-        Dim myHPWebProxy As WebProxy
+        Dim mesoproxy As WebProxy
         If g_mesoeinstellungen.mesoproxy <> "" Then
-            myHPWebProxy = New WebProxy(g_mesoeinstellungen.mesoproxy & ":" & g_mesoeinstellungen.mesoport, True)
+            mesoproxy = New WebProxy(g_mesoeinstellungen.mesoproxy & ":" & g_mesoeinstellungen.mesoport, True)
         End If
         ergtext = ""
         ' Suchprofil aufbauen

@@ -158,16 +158,14 @@ Public Class startform
         End If
 
 
-        verbindung = meso_einstellungen.Pfad
-        log.LogMessage("Pfad: " & verbindung)
+        log.LogMessage("Pfad: " & meso_einstellungen.Pfad)
         verbindung = g_dbeinstellungen.dbconnect
         ' Cuts the logged string after the 10 characters of ";Password=" and appends "****", so
         ' "…;User ID=X;Password=abc" is logged as "…;User ID=X;Password=****".
         pwdpos = verbindung.IndexOf(";Password=")
         If pwdpos >= 0 Then verbindung = verbindung.Substring(0, pwdpos + 10) & "****"
         log.LogMessage("Verbindung: " & verbindung)
-        verbindung = g_mesoeinstellungen.mesotest
-        log.LogMessage("Testen: " & verbindung)
+        log.LogMessage("Testen: " & g_mesoeinstellungen.mesotest)
         lbl_winnutzer.Text = "Windows-Nutzer: " & g_dbeinstellungen.winnutzer
         bild_ini_gruen.Visible = True
         bild_ini_grau.Visible = False
