@@ -312,9 +312,7 @@ Public Class frm_anmelden
     Private Sub btn_anmelden_Click(sender As System.Object, e As System.EventArgs) Handles btn_anmelden.Click
         ' Strucktur zum Speichern/Anzeigen der Mandanten im Feld Mandanten
         Dim cuno As New Meso43.MesoWebService43Client()
-        ' The 100 slots are only a placeholder; the result of abfrageMandanten replaces the array,
-        ' and cnt comes from its real length.
-        Dim mandanten(99) As Meso43.mandant
+        Dim mandanten() As Meso43.mandant
         Dim cnt
         Dim j
 

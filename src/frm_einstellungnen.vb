@@ -69,7 +69,7 @@ Public Class frm_einstellungnen
 
             Dim erg As Meso43.suchergebnisStrassenGIS41
             Dim suchprofil As New Meso43.suchprofil41
-            Dim strassenliste(999) As String
+            Dim strassenliste() As String
 
             Dim ergtxt As Object
             suchprofil.mandant = txt_ewomandant.Text
@@ -197,7 +197,7 @@ gehtderzugriffnichtfehlerbehandlung:
 
     Private Sub btn_mandant_test_Click(sender As Object, e As EventArgs) Handles btn_mandant_test.Click
 
-        Dim n, anzahl As Object, client As New Meso43.MesoWebService43Client, mand(99) As Meso43.mandant
+        Dim n, anzahl As Object, client As New Meso43.MesoWebService43Client, mand() As Meso43.mandant
 
         On Error GoTo fehlerabfrage
 
