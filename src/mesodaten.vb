@@ -50,8 +50,6 @@ Public Class mesodaten
             Dim status_view As New Meso43.suchergebnisPerson 'Erg
 
 
-
-
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             On Error GoTo ERR_Modul
 
@@ -80,7 +78,6 @@ Public Class mesodaten
 
 
             abf_view.mandant = g_mesoeinstellungen.mesomandant
-
 
 
             ' "00" is the only status treated as success, the same rule the search functions use.
@@ -212,7 +209,6 @@ ERR_Modul:
             OperationContext.Current.OutgoingMessageProperties(HttpRequestMessageProperty.Name) = requestMessage
 
 
-
         status_view = service.abfragePerson(abf_view)
 
 
@@ -243,7 +239,6 @@ ERR_Modul:
 
         Dim anzz As Integer
         Dim anzw As Integer
-
 
         ' Stored before the status check, so g_Datenabfrage always holds the latest reply,
         ' including failures.
